@@ -1,0 +1,22 @@
+using CodeFirstModel;
+
+namespace CodeFirstDataAccess
+{
+    /// <summary>
+    /// Drops and recreates the database on each initialization, so all stored recipes are lost.
+    /// </summary>
+    public class SeededInitializer : System.Data.Entity.DropCreateDatabaseAlways<RecipeContext>
+    {
+        protected override void Seed(RecipeContext context)
+        {
+            Recipe couscous = new Recipe();
+            couscous.RecipeName = "Seeded Recipe";
+            couscous.Headnote = "My second recipe";
+
+            // No SaveChanges here; the base initializer saves after Seed returns.
+            context.Recipes.Add(couscous);
+
+            base.Seed(context);
+        }
+    }
+}
