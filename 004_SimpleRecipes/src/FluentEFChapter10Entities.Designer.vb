@@ -5,7 +5,7 @@ Option Explicit On
 ''' There are no comments for FluentEFChapter10Entities in the schema.
 ''' </summary>
 Partial Public Class FluentEFChapter10Entities
-    Inherits Global.System.Data.Objects.ObjectContext
+    Inherits Global.System.Data.Entity.Core.Objects.ObjectContext
     '''<summary>
     ''' Initializes a new FluentEFChapter10Entities object using the connection string found in the 'FluentEFChapter10Entities' section of the application configuration file.
     '''</summary>
@@ -27,7 +27,7 @@ Partial Public Class FluentEFChapter10Entities
     '''<summary>
     ''' Initialize a new FluentEFChapter10Entities object.
     '''</summary>
-    Public Sub New(ByVal connection As Global.System.Data.EntityClient.EntityConnection)
+    Public Sub New(ByVal connection As Global.System.Data.Entity.Core.EntityClient.EntityConnection)
         MyBase.New(connection, "FluentEFChapter10Entities")
         Me.ContextOptions.LazyLoadingEnabled = true
         OnContextCreated
@@ -38,7 +38,7 @@ Partial Public Class FluentEFChapter10Entities
     '''<summary>
     ''' There are no comments for Recipes in the schema.
     '''</summary>
-    Public ReadOnly Property Recipes() As Global.System.Data.Objects.ObjectSet(Of Recipe)
+    Public ReadOnly Property Recipes() As Global.System.Data.Entity.Core.Objects.ObjectSet(Of Recipe)
         Get
             If (Me._Recipes Is Nothing) Then
                 Me._Recipes = MyBase.CreateObjectSet(Of Recipe)("Recipes")
@@ -46,7 +46,7 @@ Partial Public Class FluentEFChapter10Entities
             Return Me._Recipes
         End Get
     End Property
-    Private _Recipes As Global.System.Data.Objects.ObjectSet(Of Recipe)
+    Private _Recipes As Global.System.Data.Entity.Core.Objects.ObjectSet(Of Recipe)
 
     '''<summary>
     ''' Deprecated Method for adding a new object to the Recipes EntitySet. Consider using the .Add method of the associated ObjectSet(Of T) property instead.
@@ -58,7 +58,7 @@ Partial Public Class FluentEFChapter10Entities
     '''<summary>
     ''' There are no comments for RecipeIngredients in the schema.
     '''</summary>
-    Public ReadOnly Property RecipeIngredients() As Global.System.Data.Objects.ObjectSet(Of RecipeIngredient)
+    Public ReadOnly Property RecipeIngredients() As Global.System.Data.Entity.Core.Objects.ObjectSet(Of RecipeIngredient)
         Get
             If (Me._RecipeIngredients Is Nothing) Then
                 Me._RecipeIngredients = MyBase.CreateObjectSet(Of RecipeIngredient)("RecipeIngredients")
@@ -66,7 +66,7 @@ Partial Public Class FluentEFChapter10Entities
             Return Me._RecipeIngredients
         End Get
     End Property
-    Private _RecipeIngredients As Global.System.Data.Objects.ObjectSet(Of RecipeIngredient)
+    Private _RecipeIngredients As Global.System.Data.Entity.Core.Objects.ObjectSet(Of RecipeIngredient)
 
     '''<summary>
     ''' Deprecated Method for adding a new object to the RecipeIngredients EntitySet. Consider using the .Add method of the associated ObjectSet(Of T) property instead.

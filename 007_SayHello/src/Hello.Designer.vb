@@ -6,9 +6,9 @@ Option Explicit On
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeIngredient")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeIngredient")>  _
 Public Class RecipeIngredient
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new RecipeIngredient object.
     '''</summary>
@@ -23,7 +23,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property RecipeID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property RecipeID() As Integer
         Get
@@ -32,7 +32,7 @@ Public Class RecipeIngredient
         Set
             If (Me._RecipeID <> value) Then
                 Me.ReportPropertyChanging("RecipeID")
-                Me._RecipeID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._RecipeID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("RecipeID")
             End If
         End Set
@@ -41,7 +41,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property IngredientID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IngredientID() As Integer
         Get
@@ -50,7 +50,7 @@ Public Class RecipeIngredient
         Set
             If (Me._IngredientID <> value) Then
                 Me.ReportPropertyChanging("IngredientID")
-                Me._IngredientID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._IngredientID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("IngredientID")
             End If
         End Set
@@ -59,7 +59,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property MinimumAmount in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MinimumAmount() As String
         Get
@@ -67,7 +67,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("MinimumAmount")
-            Me._MinimumAmount = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._MinimumAmount = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("MinimumAmount")
         End Set
     End Property
@@ -75,7 +75,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property MinimumUnitID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MinimumUnitID() As Global.System.Nullable(Of Integer)
         Get
@@ -83,7 +83,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("MinimumUnitID")
-            Me._MinimumUnitID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._MinimumUnitID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("MinimumUnitID")
         End Set
     End Property
@@ -91,7 +91,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property MaximumAmount in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MaximumAmount() As String
         Get
@@ -99,7 +99,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("MaximumAmount")
-            Me._MaximumAmount = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._MaximumAmount = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("MaximumAmount")
         End Set
     End Property
@@ -107,7 +107,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property MaximumUnitId in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MaximumUnitId() As Global.System.Nullable(Of Integer)
         Get
@@ -115,7 +115,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("MaximumUnitId")
-            Me._MaximumUnitId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._MaximumUnitId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("MaximumUnitId")
         End Set
     End Property
@@ -123,7 +123,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property BakersPercentage in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BakersPercentage() As String
         Get
@@ -131,7 +131,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("BakersPercentage")
-            Me._BakersPercentage = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._BakersPercentage = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("BakersPercentage")
         End Set
     End Property
@@ -139,7 +139,7 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Property Preparation in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Preparation() As String
         Get
@@ -147,7 +147,7 @@ Public Class RecipeIngredient
         End Get
         Set
             Me.ReportPropertyChanging("Preparation")
-            Me._Preparation = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Preparation = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Preparation")
         End Set
     End Property
@@ -155,16 +155,16 @@ Public Class RecipeIngredient
     '''<summary>
     ''' There are no comments for Ingredient in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient")>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient")>  _
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Ingredient() As Ingredient
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value = value
         End Set
     End Property
     '''<summary>
@@ -172,29 +172,29 @@ Public Class RecipeIngredient
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property IngredientReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Ingredient)
+    Public Property IngredientReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Ingredient)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for Recipe in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe")>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe")>  _
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Recipe() As Recipe
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value
         End Set
     End Property
     '''<summary>
@@ -202,29 +202,29 @@ Public Class RecipeIngredient
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property RecipeReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Recipe)
+    Public Property RecipeReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Recipe)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for MaximumUnit in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit")>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit")>  _
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MaximumUnit() As Unit
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value = value
         End Set
     End Property
     '''<summary>
@@ -232,29 +232,29 @@ Public Class RecipeIngredient
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property MaximumUnitReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Unit)
+    Public Property MaximumUnitReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Unit)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for MinimumUnit in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit")>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit")>  _
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MinimumUnit() As Unit
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value = value
         End Set
     End Property
     '''<summary>
@@ -262,13 +262,13 @@ Public Class RecipeIngredient
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property MinimumUnitReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Unit)
+    Public Property MinimumUnitReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Unit)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit", value)
             End If
         End Set
     End Property
@@ -279,9 +279,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeStep")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeStep")>  _
 Public Class RecipeStep
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new RecipeStep object.
     '''</summary>
@@ -296,7 +296,7 @@ Public Class RecipeStep
     '''<summary>
     ''' There are no comments for Property RecipeID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property RecipeID() As Integer
         Get
@@ -305,7 +305,7 @@ Public Class RecipeStep
         Set
             If (Me._RecipeID <> value) Then
                 Me.ReportPropertyChanging("RecipeID")
-                Me._RecipeID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._RecipeID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("RecipeID")
             End If
         End Set
@@ -314,7 +314,7 @@ Public Class RecipeStep
     '''<summary>
     ''' There are no comments for Property StepNumber in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property StepNumber() As Integer
         Get
@@ -323,7 +323,7 @@ Public Class RecipeStep
         Set
             If (Me._StepNumber <> value) Then
                 Me.ReportPropertyChanging("StepNumber")
-                Me._StepNumber = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._StepNumber = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("StepNumber")
             End If
         End Set
@@ -332,7 +332,7 @@ Public Class RecipeStep
     '''<summary>
     ''' There are no comments for Property Text in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Text() As String
         Get
@@ -340,7 +340,7 @@ Public Class RecipeStep
         End Get
         Set
             Me.ReportPropertyChanging("Text")
-            Me._Text = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Text = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Text")
         End Set
     End Property
@@ -348,16 +348,16 @@ Public Class RecipeStep
     '''<summary>
     ''' There are no comments for Recipe in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute()>  _
     Public Property Recipe() As Recipe
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value = value
         End Set
     End Property
     '''<summary>
@@ -365,13 +365,13 @@ Public Class RecipeStep
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property RecipeReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Recipe)
+    Public Property RecipeReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Recipe)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Recipe)("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe", value)
             End If
         End Set
     End Property
@@ -382,9 +382,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeType")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="RecipeType")>  _
 Public Class RecipeType
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new RecipeType object.
     '''</summary>
@@ -397,7 +397,7 @@ Public Class RecipeType
     '''<summary>
     ''' There are no comments for Property TypeID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TypeID() As Integer
         Get
@@ -406,7 +406,7 @@ Public Class RecipeType
         Set
             If (Me._TypeID <> value) Then
                 Me.ReportPropertyChanging("TypeID")
-                Me._TypeID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._TypeID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("TypeID")
             End If
         End Set
@@ -415,7 +415,7 @@ Public Class RecipeType
     '''<summary>
     ''' There are no comments for Property Description in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Description() As String
         Get
@@ -423,7 +423,7 @@ Public Class RecipeType
         End Get
         Set
             Me.ReportPropertyChanging("Description")
-            Me._Description = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Description = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Description")
         End Set
     End Property
@@ -431,17 +431,17 @@ Public Class RecipeType
     '''<summary>
     ''' There are no comments for Recipes in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "Recipe"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "Recipe"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property Recipes() As Global.System.Data.Objects.DataClasses.EntityCollection(Of Recipe)
+    Public Property Recipes() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of Recipe)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of Recipe)("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of Recipe)("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of Recipe)("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of Recipe)("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe", value)
             End If
         End Set
     End Property
@@ -452,9 +452,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="Unit")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="Unit")>  _
 Public Class Unit
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new Unit object.
     '''</summary>
@@ -467,7 +467,7 @@ Public Class Unit
     '''<summary>
     ''' There are no comments for Property UnitID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property UnitID() As Integer
         Get
@@ -476,7 +476,7 @@ Public Class Unit
         Set
             If (Me._UnitID <> value) Then
                 Me.ReportPropertyChanging("UnitID")
-                Me._UnitID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._UnitID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("UnitID")
             End If
         End Set
@@ -485,7 +485,7 @@ Public Class Unit
     '''<summary>
     ''' There are no comments for Property Name in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Name() As String
         Get
@@ -493,7 +493,7 @@ Public Class Unit
         End Get
         Set
             Me.ReportPropertyChanging("Name")
-            Me._Name = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Name = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Name")
         End Set
     End Property
@@ -501,7 +501,7 @@ Public Class Unit
     '''<summary>
     ''' There are no comments for Property Description in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Description() As String
         Get
@@ -509,7 +509,7 @@ Public Class Unit
         End Get
         Set
             Me.ReportPropertyChanging("Description")
-            Me._Description = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Description = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Description")
         End Set
     End Property
@@ -517,51 +517,51 @@ Public Class Unit
     '''<summary>
     ''' There are no comments for RecipeIngredients in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "RecipeIngredient"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "RecipeIngredient"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property RecipeIngredients() As Global.System.Data.Objects.DataClasses.EntityCollection(Of RecipeIngredient)
+    Public Property RecipeIngredients() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of RecipeIngredient)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for RecipeIngredients1 in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "RecipeIngredient"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "RecipeIngredient"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property RecipeIngredients1() As Global.System.Data.Objects.DataClasses.EntityCollection(Of RecipeIngredient)
+    Public Property RecipeIngredients1() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of RecipeIngredient)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of RecipeIngredient)("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for WeightByUnits in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "WeightByUnit"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "WeightByUnit"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property WeightByUnits() As Global.System.Data.Objects.DataClasses.EntityCollection(Of WeightByUnit)
+    Public Property WeightByUnits() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of WeightByUnit)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of WeightByUnit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of WeightByUnit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of WeightByUnit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of WeightByUnit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit", value)
             End If
         End Set
     End Property
@@ -572,9 +572,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="WeightByUnit")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="FluentEFChapter01Model", Name:="WeightByUnit")>  _
 Public Class WeightByUnit
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new WeightByUnit object.
     '''</summary>
@@ -589,7 +589,7 @@ Public Class WeightByUnit
     '''<summary>
     ''' There are no comments for Property IngredientID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IngredientID() As Integer
         Get
@@ -598,7 +598,7 @@ Public Class WeightByUnit
         Set
             If (Me._IngredientID <> value) Then
                 Me.ReportPropertyChanging("IngredientID")
-                Me._IngredientID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._IngredientID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("IngredientID")
             End If
         End Set
@@ -607,7 +607,7 @@ Public Class WeightByUnit
     '''<summary>
     ''' There are no comments for Property UnitID in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property UnitID() As Integer
         Get
@@ -616,7 +616,7 @@ Public Class WeightByUnit
         Set
             If (Me._UnitID <> value) Then
                 Me.ReportPropertyChanging("UnitID")
-                Me._UnitID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._UnitID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("UnitID")
             End If
         End Set
@@ -625,7 +625,7 @@ Public Class WeightByUnit
     '''<summary>
     ''' There are no comments for Property Weight in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Weight() As String
         Get
@@ -633,7 +633,7 @@ Public Class WeightByUnit
         End Get
         Set
             Me.ReportPropertyChanging("Weight")
-            Me._Weight = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Weight = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Weight")
         End Set
     End Property
@@ -641,16 +641,16 @@ Public Class WeightByUnit
     '''<summary>
     ''' There are no comments for Ingredient in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Ingredient() As Ingredient
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value = value
         End Set
     End Property
     '''<summary>
@@ -658,29 +658,29 @@ Public Class WeightByUnit
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property IngredientReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Ingredient)
+    Public Property IngredientReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Ingredient)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Ingredient)("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient", value)
             End If
         End Set
     End Property
     '''<summary>
     ''' There are no comments for Unit in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Unit() As Unit
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value = value
         End Set
     End Property
     '''<summary>
@@ -688,13 +688,13 @@ Public Class WeightByUnit
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property UnitReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Unit)
+    Public Property UnitReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Unit)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Unit)("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit", value)
             End If
         End Set
     End Property

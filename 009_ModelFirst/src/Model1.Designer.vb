@@ -2,9 +2,9 @@ Option Strict On
 Option Explicit On
 
 Imports System.ComponentModel
-Imports System.Data.EntityClient
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -82,7 +82,7 @@ Public Class ModelFirstRecipesContainer
 
 End Class
 
-<System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="Recipe")>  _
+<System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="Recipe")>  _
 <DataContract(IsReference:=true)>  _
 <Serializable()>  _
 Public Class Recipe
@@ -177,7 +177,7 @@ Public Class Recipe
 
 End Class
 
-<System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="RecipeIngredient")>  _
+<System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="RecipeIngredient")>  _
 <DataContract(IsReference:=true)>  _
 <Serializable()>  _
 Public Class RecipeIngredient
@@ -300,7 +300,7 @@ Public Class RecipeIngredient
 
 End Class
 
-<System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="RecipeStep")>  _
+<System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="ModelFirstRecipes", Name:="RecipeStep")>  _
 <DataContract(IsReference:=true)>  _
 <Serializable()>  _
 Public Class RecipeStep

@@ -5,7 +5,7 @@ namespace SimpleRecipes
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    public class FluentEFChapter10Entities : global::System.Data.Objects.ObjectContext
+    public class FluentEFChapter10Entities : global::System.Data.Entity.Core.Objects.ObjectContext
     {
         #region Constructors
     
@@ -30,7 +30,7 @@ namespace SimpleRecipes
         /// <summary>
         /// Initialize a new FluentEFChapter10Entities object.
         /// </summary>
-        public FluentEFChapter10Entities(global::System.Data.EntityClient.EntityConnection connection) : 
+        public FluentEFChapter10Entities(global::System.Data.Entity.Core.EntityClient.EntityConnection connection) : 
                 base(connection, "FluentEFChapter10Entities")
         {
             ContextOptions.LazyLoadingEnabled = true;
@@ -42,7 +42,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        public global::System.Data.Objects.ObjectSet<Recipe> Recipes
+        public global::System.Data.Entity.Core.Objects.ObjectSet<Recipe> Recipes
         {
             get
             {
@@ -53,12 +53,12 @@ namespace SimpleRecipes
                 return _Recipes;
             }
         }
-        private global::System.Data.Objects.ObjectSet<Recipe> _Recipes;
+        private global::System.Data.Entity.Core.Objects.ObjectSet<Recipe> _Recipes;
     
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        public global::System.Data.Objects.ObjectSet<RecipeIngredient> RecipeIngredients
+        public global::System.Data.Entity.Core.Objects.ObjectSet<RecipeIngredient> RecipeIngredients
         {
             get
             {
@@ -69,7 +69,7 @@ namespace SimpleRecipes
                 return _RecipeIngredients;
             }
         }
-        private global::System.Data.Objects.ObjectSet<RecipeIngredient> _RecipeIngredients;
+        private global::System.Data.Entity.Core.Objects.ObjectSet<RecipeIngredient> _RecipeIngredients;
 
         #endregion
         #region AddTo Methods
@@ -99,10 +99,10 @@ namespace SimpleRecipes
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter10Model", Name="Recipe")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter10Model", Name="Recipe")]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
     [global::System.Serializable()]
-    public class Recipe : global::System.Data.Objects.DataClasses.EntityObject
+    public class Recipe : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject
     {
         #region Factory Method
     
@@ -123,7 +123,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Int32 RecipeId
         {
@@ -136,7 +136,7 @@ namespace SimpleRecipes
                 if (_RecipeId != value)
                 {
                     ReportPropertyChanging("RecipeId");
-                    _RecipeId = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _RecipeId = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("RecipeId");
                 }
             }
@@ -146,7 +146,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String RecipeName
         {
@@ -157,7 +157,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("RecipeName");
-                _RecipeName = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _RecipeName = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("RecipeName");
             }
         }
@@ -166,7 +166,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String Headnote
         {
@@ -177,7 +177,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("Headnote");
-                _Headnote = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Headnote = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Headnote");
             }
         }
@@ -192,18 +192,18 @@ namespace SimpleRecipes
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "RecipeIngredient")]
-        public global::System.Data.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "RecipeIngredient")]
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients
         {
             get
             {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "RecipeIngredient");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "RecipeIngredient");
             }
             set
             {
                 if ((value != null))
                 {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "RecipeIngredient", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "RecipeIngredient", value);
                 }
             }
         }
@@ -214,10 +214,10 @@ namespace SimpleRecipes
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter10Model", Name="RecipeIngredient")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter10Model", Name="RecipeIngredient")]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
     [global::System.Serializable()]
-    public class RecipeIngredient : global::System.Data.Objects.DataClasses.EntityObject
+    public class RecipeIngredient : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject
     {
         #region Factory Method
     
@@ -240,7 +240,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Int32 IngredientId
         {
@@ -253,7 +253,7 @@ namespace SimpleRecipes
                 if (_IngredientId != value)
                 {
                     ReportPropertyChanging("IngredientId");
-                    _IngredientId = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _IngredientId = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("IngredientId");
                 }
             }
@@ -263,7 +263,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Int32 RecipeId
         {
@@ -274,7 +274,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("RecipeId");
-                _RecipeId = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                _RecipeId = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                 ReportPropertyChanged("RecipeId");
             }
         }
@@ -283,7 +283,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String Preparation
         {
@@ -294,7 +294,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("Preparation");
-                _Preparation = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Preparation = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Preparation");
             }
         }
@@ -303,7 +303,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Nullable<global::System.Decimal> Amount
         {
@@ -314,7 +314,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("Amount");
-                _Amount = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                _Amount = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                 ReportPropertyChanged("Amount");
             }
         }
@@ -323,7 +323,7 @@ namespace SimpleRecipes
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String Unit
         {
@@ -334,7 +334,7 @@ namespace SimpleRecipes
             set
             {
                 ReportPropertyChanging("Unit");
-                _Unit = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Unit = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Unit");
             }
         }
@@ -349,16 +349,16 @@ namespace SimpleRecipes
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "Recipe")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "Recipe")]
         public Recipe Recipe
         {
             get
             {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe").Value;
             }
             set
             {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value;
             }
         }
         /// <summary>
@@ -366,17 +366,17 @@ namespace SimpleRecipes
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Recipe> RecipeReference
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Recipe> RecipeReference
         {
             get
             {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe");
             }
             set
             {
                 if ((value != null))
                 {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter10Model.FK_RecipeIngredient_Recipe", "Recipe", value);
                 }
             }
         }

@@ -1,13 +1,13 @@
 #region EDM Relationship Metadata
 
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Ingredient), "RecipeIngredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Recipe), "RecipeIngredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit", global::System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.Unit), "RecipeIngredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Unit), "RecipeIngredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Recipe), "RecipeStep", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeStep))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "RecipeType", global::System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.RecipeType), "Recipe", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.Recipe))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Ingredient), "WeightByUnit", global::System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.WeightByUnit))]
-[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Unit), "WeightByUnit", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.WeightByUnit))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Ingredient), "RecipeIngredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Recipe), "RecipeIngredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.Unit), "RecipeIngredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Unit), "RecipeIngredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeIngredient))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Recipe), "RecipeStep", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.RecipeStep))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "RecipeType", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.RecipeType), "Recipe", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.Recipe))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Ingredient), "WeightByUnit", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, typeof(global::SayHello.WeightByUnit))]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SayHello.Unit), "WeightByUnit", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SayHello.WeightByUnit))]
 
 #endregion
 
@@ -19,8 +19,8 @@ namespace SayHello {
     /// </summary>
     [global::System.Serializable()]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeIngredient")]
-    public class RecipeIngredient : global::System.Data.Objects.DataClasses.EntityObject {
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeIngredient")]
+    public class RecipeIngredient : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject {
         /// <summary>
         /// Create a new RecipeIngredient object.
         /// </summary>
@@ -35,7 +35,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int RecipeID {
             get {
@@ -44,7 +44,7 @@ namespace SayHello {
             set {
                 if ((_RecipeID != value)) {
                     ReportPropertyChanging("RecipeID");
-                    _RecipeID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _RecipeID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("RecipeID");
                 }
             }
@@ -53,7 +53,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int IngredientID {
             get {
@@ -62,7 +62,7 @@ namespace SayHello {
             set {
                 if ((_IngredientID != value)) {
                     ReportPropertyChanging("IngredientID");
-                    _IngredientID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _IngredientID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("IngredientID");
                 }
             }
@@ -71,7 +71,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string MinimumAmount {
             get {
@@ -79,7 +79,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("MinimumAmount");
-                _MinimumAmount = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _MinimumAmount = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("MinimumAmount");
             }
         }
@@ -87,7 +87,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Nullable<int> MinimumUnitID {
             get {
@@ -95,7 +95,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("MinimumUnitID");
-                _MinimumUnitID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                _MinimumUnitID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                 ReportPropertyChanged("MinimumUnitID");
             }
         }
@@ -103,7 +103,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string MaximumAmount {
             get {
@@ -111,7 +111,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("MaximumAmount");
-                _MaximumAmount = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _MaximumAmount = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("MaximumAmount");
             }
         }
@@ -119,7 +119,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Nullable<int> MaximumUnitId {
             get {
@@ -127,7 +127,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("MaximumUnitId");
-                _MaximumUnitId = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                _MaximumUnitId = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                 ReportPropertyChanged("MaximumUnitId");
             }
         }
@@ -135,7 +135,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string BakersPercentage {
             get {
@@ -143,7 +143,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("BakersPercentage");
-                _BakersPercentage = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _BakersPercentage = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("BakersPercentage");
             }
         }
@@ -151,7 +151,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Preparation {
             get {
@@ -159,7 +159,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Preparation");
-                _Preparation = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Preparation = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Preparation");
             }
         }
@@ -167,16 +167,16 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Ingredient Ingredient {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient").Value = value;
             }
         }
         /// <summary>
@@ -184,29 +184,29 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Ingredient> IngredientReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Ingredient> IngredientReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Ingredient>("FluentEFChapter01Model.FK_RecipeIngredient_Ingredient", "Ingredient", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Recipe Recipe {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe").Value = value;
             }
         }
         /// <summary>
@@ -214,29 +214,29 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Recipe> RecipeReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Recipe> RecipeReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeIngredient_Recipe", "Recipe", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Unit MaximumUnit {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit").Value = value;
             }
         }
         /// <summary>
@@ -244,29 +244,29 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Unit> MaximumUnitReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Unit> MaximumUnitReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "Unit", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Unit MinimumUnit {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit").Value = value;
             }
         }
         /// <summary>
@@ -274,13 +274,13 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Unit> MinimumUnitReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Unit> MinimumUnitReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "Unit", value);
                 }
             }
         }
@@ -290,8 +290,8 @@ namespace SayHello {
     /// </summary>
     [global::System.Serializable()]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeStep")]
-    public class RecipeStep : global::System.Data.Objects.DataClasses.EntityObject {
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeStep")]
+    public class RecipeStep : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject {
         /// <summary>
         /// Create a new RecipeStep object.
         /// </summary>
@@ -306,7 +306,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int RecipeID {
             get {
@@ -315,7 +315,7 @@ namespace SayHello {
             set {
                 if ((_RecipeID != value)) {
                     ReportPropertyChanging("RecipeID");
-                    _RecipeID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _RecipeID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("RecipeID");
                 }
             }
@@ -324,7 +324,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int StepNumber {
             get {
@@ -333,7 +333,7 @@ namespace SayHello {
             set {
                 if ((_StepNumber != value)) {
                     ReportPropertyChanging("StepNumber");
-                    _StepNumber = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _StepNumber = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("StepNumber");
                 }
             }
@@ -342,7 +342,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Text {
             get {
@@ -350,7 +350,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Text");
-                _Text = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Text = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Text");
             }
         }
@@ -358,16 +358,16 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Recipe Recipe {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe").Value = value;
             }
         }
         /// <summary>
@@ -375,13 +375,13 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Recipe> RecipeReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Recipe> RecipeReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Recipe>("FluentEFChapter01Model.FK_RecipeStep_Recipe", "Recipe", value);
                 }
             }
         }
@@ -391,8 +391,8 @@ namespace SayHello {
     /// </summary>
     [global::System.Serializable()]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeType")]
-    public class RecipeType : global::System.Data.Objects.DataClasses.EntityObject {
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="RecipeType")]
+    public class RecipeType : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject {
         /// <summary>
         /// Create a new RecipeType object.
         /// </summary>
@@ -405,7 +405,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int TypeID {
             get {
@@ -414,7 +414,7 @@ namespace SayHello {
             set {
                 if ((_TypeID != value)) {
                     ReportPropertyChanging("TypeID");
-                    _TypeID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _TypeID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("TypeID");
                 }
             }
@@ -423,7 +423,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Description {
             get {
@@ -431,7 +431,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Description");
-                _Description = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Description = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Description");
             }
         }
@@ -439,17 +439,17 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "Recipe")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "Recipe")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        public global::System.Data.Objects.DataClasses.EntityCollection<Recipe> Recipes {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<Recipe> Recipes {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<Recipe>("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<Recipe>("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<Recipe>("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<Recipe>("FluentEFChapter01Model.FK_Recipe_RecipeType", "Recipe", value);
                 }
             }
         }
@@ -459,8 +459,8 @@ namespace SayHello {
     /// </summary>
     [global::System.Serializable()]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="Unit")]
-    public class Unit : global::System.Data.Objects.DataClasses.EntityObject {
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="Unit")]
+    public class Unit : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject {
         /// <summary>
         /// Create a new Unit object.
         /// </summary>
@@ -473,7 +473,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int UnitID {
             get {
@@ -482,7 +482,7 @@ namespace SayHello {
             set {
                 if ((_UnitID != value)) {
                     ReportPropertyChanging("UnitID");
-                    _UnitID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _UnitID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("UnitID");
                 }
             }
@@ -491,7 +491,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Name {
             get {
@@ -499,7 +499,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Name");
-                _Name = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Name = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Name");
             }
         }
@@ -507,7 +507,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Description {
             get {
@@ -515,7 +515,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Description");
-                _Description = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Description = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Description");
             }
         }
@@ -523,51 +523,51 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "RecipeIngredient")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "RecipeIngredient")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        public global::System.Data.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit", "RecipeIngredient", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "RecipeIngredient")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "RecipeIngredient")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        public global::System.Data.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients1 {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<RecipeIngredient> RecipeIngredients1 {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<RecipeIngredient>("FluentEFChapter01Model.FK_RecipeIngredient_Unit1", "RecipeIngredient", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "WeightByUnit")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "WeightByUnit")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
-        public global::System.Data.Objects.DataClasses.EntityCollection<WeightByUnit> WeightByUnits {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<WeightByUnit> WeightByUnits {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<WeightByUnit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<WeightByUnit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<WeightByUnit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedCollection<WeightByUnit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "WeightByUnit", value);
                 }
             }
         }
@@ -577,8 +577,8 @@ namespace SayHello {
     /// </summary>
     [global::System.Serializable()]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="WeightByUnit")]
-    public class WeightByUnit : global::System.Data.Objects.DataClasses.EntityObject {
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter01Model", Name="WeightByUnit")]
+    public class WeightByUnit : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject {
         /// <summary>
         /// Create a new WeightByUnit object.
         /// </summary>
@@ -593,7 +593,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int IngredientID {
             get {
@@ -602,7 +602,7 @@ namespace SayHello {
             set {
                 if ((_IngredientID != value)) {
                     ReportPropertyChanging("IngredientID");
-                    _IngredientID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _IngredientID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("IngredientID");
                 }
             }
@@ -611,7 +611,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public int UnitID {
             get {
@@ -620,7 +620,7 @@ namespace SayHello {
             set {
                 if ((_UnitID != value)) {
                     ReportPropertyChanging("UnitID");
-                    _UnitID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _UnitID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("UnitID");
                 }
             }
@@ -629,7 +629,7 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string Weight {
             get {
@@ -637,7 +637,7 @@ namespace SayHello {
             }
             set {
                 ReportPropertyChanging("Weight");
-                _Weight = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Weight = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Weight");
             }
         }
@@ -645,16 +645,16 @@ namespace SayHello {
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Ingredient Ingredient {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient").Value = value;
             }
         }
         /// <summary>
@@ -662,29 +662,29 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Ingredient> IngredientReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Ingredient> IngredientReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Ingredient>("FluentEFChapter01Model.FK_WeightByUnit_Ingredient", "Ingredient", value);
                 }
             }
         }
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit")]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit")]
         [global::System.Xml.Serialization.XmlIgnoreAttribute()]
         [global::System.Xml.Serialization.SoapIgnoreAttribute()]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public Unit Unit {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value;
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value;
             }
             set {
-                ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value = value;
+                ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit").Value = value;
             }
         }
         /// <summary>
@@ -692,13 +692,13 @@ namespace SayHello {
         /// </summary>
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         [global::System.ComponentModel.Browsable(false)]
-        public global::System.Data.Objects.DataClasses.EntityReference<Unit> UnitReference {
+        public global::System.Data.Entity.Core.Objects.DataClasses.EntityReference<Unit> UnitReference {
             get {
-                return ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit");
+                return ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit");
             }
             set {
                 if ((value != null)) {
-                    ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit", value);
+                    ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.InitializeRelatedReference<Unit>("FluentEFChapter01Model.FK_WeightByUnit_Unit", "Unit", value);
                 }
             }
         }

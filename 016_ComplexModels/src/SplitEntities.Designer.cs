@@ -7,7 +7,7 @@ namespace ComplexModels
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    public class SplitEntities : global::System.Data.Objects.ObjectContext
+    public class SplitEntities : global::System.Data.Entity.Core.Objects.ObjectContext
     {
         /// <summary>
         /// Initializes a new SplitEntities object using the connection string found in the 'SplitEntities' section of the application configuration file.
@@ -30,7 +30,7 @@ namespace ComplexModels
         /// <summary>
         /// Initialize a new SplitEntities object.
         /// </summary>
-        public SplitEntities(global::System.Data.EntityClient.EntityConnection connection)
+        public SplitEntities(global::System.Data.Entity.Core.EntityClient.EntityConnection connection)
             : base(connection, "SplitEntities")
         {
             this.ContextOptions.LazyLoadingEnabled = true;
@@ -38,12 +38,12 @@ namespace ComplexModels
 
         #region ObjectSet Properties
         
-        private global::System.Data.Objects.ObjectSet<SplitCustomer> _SplitCustomers;
+        private global::System.Data.Entity.Core.Objects.ObjectSet<SplitCustomer> _SplitCustomers;
 
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        public global::System.Data.Objects.ObjectSet<SplitCustomer> SplitCustomers
+        public global::System.Data.Entity.Core.Objects.ObjectSet<SplitCustomer> SplitCustomers
         {
             get
             {
@@ -76,10 +76,10 @@ namespace ComplexModels
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model1", Name="SplitCustomer")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model1", Name="SplitCustomer")]
     [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
     [global::System.Serializable()]
-    public class SplitCustomer : global::System.Data.Objects.DataClasses.EntityObject
+    public class SplitCustomer : global::System.Data.Entity.Core.Objects.DataClasses.EntityObject
     {
         #region Factory Method
         
@@ -100,7 +100,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.Int32 CustomerID
         {
@@ -113,7 +113,7 @@ namespace ComplexModels
                 if (_CustomerID != value)
                 {
                     ReportPropertyChanging("CustomerID");
-                    _CustomerID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    _CustomerID = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value);
                     ReportPropertyChanged("CustomerID");
                 }
             }
@@ -123,7 +123,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String FirstName
         {
@@ -134,7 +134,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("FirstName");
-                _FirstName = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _FirstName = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("FirstName");
             }
         }
@@ -143,7 +143,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String Surname
         {
@@ -154,7 +154,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("Surname");
-                _Surname = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _Surname = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("Surname");
             }
         }
@@ -163,7 +163,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String HomeAddressStreet
         {
@@ -174,7 +174,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("HomeAddressStreet");
-                _HomeAddressStreet = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _HomeAddressStreet = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("HomeAddressStreet");
             }
         }
@@ -183,7 +183,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String HomeAddressState
         {
@@ -194,7 +194,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("HomeAddressState");
-                _HomeAddressState = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _HomeAddressState = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("HomeAddressState");
             }
         }
@@ -203,7 +203,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String HomeAddressZip
         {
@@ -214,7 +214,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("HomeAddressZip");
-                _HomeAddressZip = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _HomeAddressZip = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("HomeAddressZip");
             }
         }
@@ -223,7 +223,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String HomeAddressCity
         {
@@ -234,7 +234,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("HomeAddressCity");
-                _HomeAddressCity = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _HomeAddressCity = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("HomeAddressCity");
             }
         }
@@ -243,7 +243,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String BusinessAddressStreet
         {
@@ -254,7 +254,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("BusinessAddressStreet");
-                _BusinessAddressStreet = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _BusinessAddressStreet = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("BusinessAddressStreet");
             }
         }
@@ -263,7 +263,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String BusinessAddressState
         {
@@ -274,7 +274,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("BusinessAddressState");
-                _BusinessAddressState = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _BusinessAddressState = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("BusinessAddressState");
             }
         }
@@ -283,7 +283,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String BusinessAddressZip
         {
@@ -294,7 +294,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("BusinessAddressZip");
-                _BusinessAddressZip = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _BusinessAddressZip = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("BusinessAddressZip");
             }
         }
@@ -303,7 +303,7 @@ namespace ComplexModels
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        [global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
         [global::System.Runtime.Serialization.DataMemberAttribute()]
         public global::System.String BusinessAddressCity
         {
@@ -314,7 +314,7 @@ namespace ComplexModels
             set
             {
                 ReportPropertyChanging("BusinessAddressCity");
-                _BusinessAddressCity = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                _BusinessAddressCity = global::System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
                 ReportPropertyChanged("BusinessAddressCity");
             }
         }

@@ -2,16 +2,16 @@ namespace ComplexModels
 {
     using System;
     using System.ComponentModel;
-    using System.Data.EntityClient;
-    using System.Data.Objects;
-    using System.Data.Objects.DataClasses;
+    using System.Data.Entity.Core.EntityClient;
+    using System.Data.Entity.Core.Objects;
+    using System.Data.Entity.Core.Objects.DataClasses;
     using System.Runtime.Serialization;
     using System.Xml.Serialization;
     
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTIngredient")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTIngredient")]
     [KnownType(typeof(global::ComplexModels.TPTBakedGood))]
     [Serializable()]
     [DataContract(IsReference=true)]
@@ -187,7 +187,7 @@ namespace ComplexModels
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTBakedGood")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTBakedGood")]
     [Serializable()]
     [DataContract(IsReference=true)]
     public class TPTBakedGood : TPTIngredient
@@ -274,7 +274,7 @@ namespace ComplexModels
     /// <summary>
     /// No Metadata Documentation available.
     /// </summary>
-    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTRecipe")]
+    [global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="FluentEFChapter04Model3", Name="TPTRecipe")]
     [Serializable()]
     [DataContract(IsReference=true)]
     public class TPTRecipe : EntityObject
