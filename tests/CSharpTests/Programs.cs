@@ -13,14 +13,14 @@ namespace CSharpTests
     /// <summary>Starts the built programs as a user does and reads their databases back.</summary>
     static class Programs
     {
-        /// <summary>Runs part/src/bin/Configuration/net48/exe under Mono and returns its output.</summary>
-        public static string Run(string part, string exe, string input = "")
+        /// <summary>Runs project/bin/Configuration/net48/exe under Mono and returns its output.</summary>
+        public static string Run(string project, string exe, string input = "")
         {
             string root = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar);
             string configuration = Path.GetFileName(Path.GetDirectoryName(root));
             while (!File.Exists(Path.Combine(root, "Recipes.sln")))
                 root = Path.GetDirectoryName(root);
-            string path = Path.Combine(root, part, "src", "bin", configuration, "net48", exe);
+            string path = Path.Combine(root, project, "bin", configuration, "net48", exe);
             var start = new ProcessStartInfo("mono", "\"" + path + "\"")
             {
                 UseShellExecute = false,

@@ -5,14 +5,14 @@ Imports System.IO
 
 ''' <summary>Starts the built programs as a user does and reads their databases back.</summary>
 Module Programs
-    ''' <summary>Runs part/src/bin/Configuration/net48/exe under Mono and returns its output.</summary>
-    Function Run(part As String, exe As String, Optional input As String = "") As String
+    ''' <summary>Runs project/bin/Configuration/net48/exe under Mono and returns its output.</summary>
+    Function Run(project As String, exe As String, Optional input As String = "") As String
         Dim root = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
         Dim configuration = Path.GetFileName(Path.GetDirectoryName(root))
         While Not File.Exists(Path.Combine(root, "Recipes.sln"))
             root = Path.GetDirectoryName(root)
         End While
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(root, part, "src", "bin", configuration, "net48", exe) & """") With {
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(root, project, "bin", configuration, "net48", exe) & """") With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using program = Process.Start(start)
             program.StandardInput.Write(input)

@@ -1,0 +1,40 @@
+Imports System.Data.Entity
+Imports System.Data.Entity.Validation
+Imports CodeFirstDataAccess
+Imports CodeFirstModel
+
+Public Class CodeFirstTests
+    <Fact>
+    Sub CFAnnotationsRecreatesItsDatabaseWithOneAmountAndNoPercentage()
+        For runNumber = 1 To 2
+            Programs.Run("005_CFAnnotations/src", "CFAnnotations.VB.exe")
+            Assert.Equal({"some ingredient|5|"}, Programs.Rows("CFAnnotations", "SELECT Name, Amount, Unit FROM IngredientAmounts"))
+            Assert.Equal({"0"}, Programs.Rows("CFAnnotations", "SELECT COUNT(*) FROM BakersPercentages"))
+        Next
+    End Sub
+
+    <Fact>
+    Sub RecipeNameIsRequiredAndAtMostFiftyCharacters()
+        ' As CodeFirstConsole does; MySql.Data 6.9.5 cannot read the utf8mb3 history table that a
+        ' model check would.
+        Database.SetInitializer(New SeededInitializer())
+        Dim count = Function()
+                        Using context As New RecipeContext()
+                            Return context.Recipes.Count()
+                        End Using
+                    End Function
+        Dim before = count()
+        For Each invalid In {Nothing, New String("n"c, 51)}
+            Using context As New RecipeContext()
+                context.Recipes.Add(New Recipe With {.RecipeName = invalid})
+                Assert.Throws(Of DbEntityValidationException)(Sub() context.SaveChanges())
+            End Using
+        Next
+        Assert.Equal(before, count())
+        Using context As New RecipeContext()
+            context.Recipes.Add(New Recipe With {.RecipeName = New String("n"c, 50)})
+            context.SaveChanges()
+        End Using
+        Assert.Equal(before + 1, count())
+    End Sub
+End Class
