@@ -9,6 +9,18 @@ Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeCategory", "RecipeCategory", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Global.SayHello.RecipeCategory), "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.Recipe))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_Recipe_RecipeType", "RecipeType", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Global.SayHello.RecipeType), "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.Recipe))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Ingredient", "Ingredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SayHello.Ingredient), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.RecipeIngredient))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Recipe", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SayHello.Recipe), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.RecipeIngredient))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit", "Unit", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Global.SayHello.Unit), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.RecipeIngredient))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeIngredient_Unit1", "Unit", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Global.SayHello.Unit), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.RecipeIngredient))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_RecipeStep_Recipe", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SayHello.Recipe), "RecipeStep", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.RecipeStep))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Ingredient", "Ingredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SayHello.Ingredient), "WeightByUnit", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.WeightByUnit))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "FK_WeightByUnit_Unit", "Unit", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SayHello.Unit), "WeightByUnit", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.WeightByUnit))>
+<Assembly: EdmRelationshipAttribute("FluentEFChapter01Model", "RecipePan", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.Recipe), "Pan", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SayHello.Pan))>
+
 ''' <summary>
 ''' There are no comments for FluentEFChapter01Entities in the schema.
 ''' </summary>
