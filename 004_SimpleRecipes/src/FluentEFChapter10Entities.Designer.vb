@@ -1,6 +1,9 @@
 Option Strict On
 Option Explicit On
 
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.SimpleRecipes.Recipe), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.SimpleRecipes.RecipeIngredient), True)>
+
 ''' <summary>
 ''' There are no comments for FluentEFChapter10Entities in the schema.
 ''' </summary>

@@ -1,3 +1,6 @@
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()]
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("FluentEFChapter10Model", "FK_RecipeIngredient_Recipe", "Recipe", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, typeof(global::SimpleRecipes.Recipe), "RecipeIngredient", global::System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, typeof(global::SimpleRecipes.RecipeIngredient), true)]
+
 namespace SimpleRecipes
 {
     #region Contexts
