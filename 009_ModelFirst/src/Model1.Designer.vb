@@ -8,6 +8,10 @@ Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("ModelFirstRecipes", "RecipeRecipeIngredient", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.ModelFirst.Recipe), "RecipeIngredient", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.ModelFirst.RecipeIngredient))>
+<Assembly: EdmRelationshipAttribute("ModelFirstRecipes", "RecipeRecipeStep", "Recipe", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.ModelFirst.Recipe), "RecipeStep", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.ModelFirst.RecipeStep))>
+
 Public Class ModelFirstRecipesContainer
     Inherits ObjectContext
 

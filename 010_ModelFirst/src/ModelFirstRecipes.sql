@@ -1,0 +1,23 @@
+-- The ModelFirstRecipes database of the C# ModelFirstRecipesContainer (010), as ModelFirstRecipes.ssdl describes it.
+CREATE DATABASE IF NOT EXISTS ModelFirstRecipes;
+USE ModelFirstRecipes;
+CREATE TABLE IF NOT EXISTS Recipes (
+  RecipeId int NOT NULL AUTO_INCREMENT,
+  RecipeName varchar(100),
+  Headnote longtext,
+  PRIMARY KEY (RecipeId)
+);
+CREATE TABLE IF NOT EXISTS RecipeIngredients (
+  IngredientId int NOT NULL AUTO_INCREMENT,
+  RecipeID int NOT NULL,
+  Preparation varchar(100),
+  Amount decimal(18,2),
+  Unit varchar(50),
+  PRIMARY KEY (IngredientId)
+);
+CREATE TABLE IF NOT EXISTS RecipeSteps (
+  StepNumber int NOT NULL,
+  RecipeID int NOT NULL,
+  Text longtext,
+  PRIMARY KEY (StepNumber)
+);

@@ -1,0 +1,36 @@
+using System.Linq;
+using ModelFirst;
+using Xunit;
+
+namespace CSharpTests
+{
+    public class ModelFirstTests
+    {
+        [Fact]
+        public void RecipeIngredientAndStepRoundTrip()
+        {
+            int recipeId, stepNumber;
+            using (var context = new ModelFirstRecipesContainer())
+            {
+                var recipe = new Recipe { RecipeName = "Porridge", Headnote = "Oats" };
+                context.Recipes.AddObject(recipe);
+                context.SaveChanges();
+                recipeId = recipe.RecipeId;
+                stepNumber = (context.RecipeSteps.Max(s => (int?)s.StepNumber) ?? 0) + 1;
+                context.RecipeIngredients.AddObject(new RecipeIngredient { RecipeID = recipeId, Amount = 2, Unit = "cups", Preparation = "rolled" });
+                context.RecipeSteps.AddObject(new RecipeStep { StepNumber = stepNumber, RecipeID = recipeId, Text = "Simmer" });
+                context.SaveChanges();
+            }
+            using (var context = new ModelFirstRecipesContainer())
+            {
+                Recipe recipe = context.Recipes.Single(r => r.RecipeId == recipeId);
+                RecipeIngredient ingredient = context.RecipeIngredients.Single(i => i.RecipeID == recipeId);
+                RecipeStep step = context.RecipeSteps.Single(s => s.RecipeID == recipeId);
+                Assert.Equal("Porridge|Oats|cups rolled|Simmer", string.Join("|", recipe.RecipeName, recipe.Headnote,
+                    ingredient.Unit + " " + ingredient.Preparation, step.Text));
+                Assert.Equal(2m, ingredient.Amount);
+                Assert.Equal(stepNumber, step.StepNumber);
+            }
+        }
+    }
+}
