@@ -1,5 +1,7 @@
 #pragma warning disable 1591
 
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()]
+
 namespace ComplexModels
 {
     #region Contexts

@@ -1,3 +1,5 @@
+[assembly: global::System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()]
+
 namespace ComplexModels {
     using System;
     using System.Data.Entity.Core.EntityClient;
