@@ -20,9 +20,8 @@ namespace CSharpTests
         public void CodeFirstConsoleSeedsThenAddsItsRecipe()
         {
             Programs.Run("008_CodeFirstConsole/src", "CodeFirstConsole.exe");
-            // Name is an nvarchar(50), utf8mb3 on MariaDB, which MySql.Data 6.9.5 cannot read as it is.
             Assert.Equal(new[] { "Seeded Recipe|My second recipe", "My Recipe|My first recipe" },
-                Programs.Rows("CodeFirst", "SELECT CONVERT(Name USING utf8mb4), Headnote FROM Recipes ORDER BY RecipeID"));
+                Programs.Rows("CodeFirst", "SELECT Name, Headnote FROM Recipes ORDER BY RecipeID"));
         }
     }
 }

@@ -14,10 +14,18 @@ Public Class CodeFirstTests
     End Sub
 
     <Fact>
+    Sub RecipeContextReadsBackWholeRecipesThatCodeFirstConsoleLeft()
+        Programs.Run("008_CodeFirstConsole/src", "CodeFirstConsole.exe")
+        Database.SetInitializer(New CreateDatabaseIfNotExists(Of RecipeContext)())
+        Using context As New RecipeContext()
+            Assert.Equal({"Seeded Recipe|My second recipe", "My Recipe|My first recipe"},
+                         context.Recipes.OrderBy(Function(r) r.RecipeID).ToList().Select(Function(r) r.RecipeName & "|" & r.Headnote))
+        End Using
+    End Sub
+
+    <Fact>
     Sub RecipeNameIsRequiredAndAtMostFiftyCharacters()
-        ' As CodeFirstConsole does; MySql.Data 6.9.5 cannot read the utf8mb3 history table that a
-        ' model check would.
-        Database.SetInitializer(New SeededInitializer())
+        Database.SetInitializer(New CreateDatabaseIfNotExists(Of RecipeContext)())
         Dim count = Function()
                         Using context As New RecipeContext()
                             Return context.Recipes.Count()
