@@ -261,17 +261,17 @@ Public Class RecipeIngredient
         End Set
     End Property
 
-    Private _Unit As Global.System.Nullable(Of Decimal)
+    Private _Unit As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <DataMember()>  _
-    Public Property Unit() As Global.System.Nullable(Of Decimal)
+    Public Property Unit() As String
         Get
             Return Me._Unit
         End Get
         Set
             Me.ReportPropertyChanging("Unit")
-            Me._Unit = StructuralObject.SetValidValue(value)
+            Me._Unit = StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Unit")
         End Set
     End Property
@@ -341,16 +341,18 @@ Public Class RecipeStep
 
     Private _RecipeID As Integer
 
-    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <DataMember()>  _
     Public Property RecipeID() As Integer
         Get
             Return Me._RecipeID
         End Get
         Set
-            Me.ReportPropertyChanging("RecipeID")
-            Me._RecipeID = StructuralObject.SetValidValue(value)
-            Me.ReportPropertyChanged("RecipeID")
+            If (Me._RecipeID <> value) Then
+                Me.ReportPropertyChanging("RecipeID")
+                Me._RecipeID = StructuralObject.SetValidValue(value)
+                Me.ReportPropertyChanged("RecipeID")
+            End If
         End Set
     End Property
 

@@ -12,7 +12,7 @@ CREATE TABLE IF NOT EXISTS RecipeIngredients (
   RecipeID int NOT NULL,
   Preparation varchar(100),
   Amount decimal(18,2),
-  Unit decimal(18,2),
+  Unit varchar(50),
   PRIMARY KEY (IngredientId),
   CONSTRAINT RecipeRecipeIngredient FOREIGN KEY (RecipeID) REFERENCES Recipes (RecipeId)
 );
@@ -20,6 +20,6 @@ CREATE TABLE IF NOT EXISTS RecipeSteps (
   StepNumber int NOT NULL,
   RecipeID int NOT NULL,
   Text longtext,
-  PRIMARY KEY (StepNumber),
+  PRIMARY KEY (RecipeID, StepNumber),
   CONSTRAINT RecipeRecipeStep FOREIGN KEY (RecipeID) REFERENCES Recipes (RecipeId)
 );

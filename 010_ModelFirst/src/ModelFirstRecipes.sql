@@ -19,5 +19,5 @@ CREATE TABLE IF NOT EXISTS RecipeSteps (
   StepNumber int NOT NULL,
   RecipeID int NOT NULL,
   Text longtext,
-  PRIMARY KEY (StepNumber)
+  PRIMARY KEY (RecipeID, StepNumber)
 );

@@ -428,8 +428,8 @@ namespace ModelFirst
         public static RecipeStep CreateRecipeStep(global::System.Int32 stepNumber, global::System.Int32 recipeID)
         {
             RecipeStep recipeStep = new RecipeStep();
-            // StepNumber alone is the entity key, so two steps with the same number clash in one
-            // context even when they belong to different recipes.
+            // StepNumber and RecipeID together are the entity key, so each recipe numbers its own
+            // steps.
             recipeStep.StepNumber = stepNumber;
             // Links the step to its recipe by id; nothing here checks that the recipe exists.
             recipeStep.RecipeID = recipeID;
@@ -469,7 +469,7 @@ namespace ModelFirst
         /// <summary>
         /// No Metadata Documentation available.
         /// </summary>
-        [EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=false)]
+        [EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
         [DataMemberAttribute()]
         public global::System.Int32 RecipeID
         {
@@ -479,12 +479,15 @@ namespace ModelFirst
             }
             set
             {
-                // Non-key property, so change notification happens on every set.
-                OnRecipeIDChanging(value);
-                ReportPropertyChanging("RecipeID");
-                _RecipeID = StructuralObject.SetValidValue(value);
-                ReportPropertyChanged("RecipeID");
-                OnRecipeIDChanged();
+                // Part of the key, so equal values are skipped, as with StepNumber.
+                if (_RecipeID != value)
+                {
+                    OnRecipeIDChanging(value);
+                    ReportPropertyChanging("RecipeID");
+                    _RecipeID = StructuralObject.SetValidValue(value);
+                    ReportPropertyChanged("RecipeID");
+                    OnRecipeIDChanged();
+                }
             }
         }
         private global::System.Int32 _RecipeID;

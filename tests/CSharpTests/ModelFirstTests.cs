@@ -9,16 +9,19 @@ namespace CSharpTests
         [Fact]
         public void RecipeIngredientAndStepRoundTrip()
         {
-            int recipeId, stepNumber;
+            int recipeId;
             using (var context = new ModelFirstRecipesContainer())
             {
                 var recipe = new Recipe { RecipeName = "Porridge", Headnote = "Oats" };
+                var other = new Recipe { RecipeName = "Toast" };
                 context.Recipes.AddObject(recipe);
+                context.Recipes.AddObject(other);
                 context.SaveChanges();
                 recipeId = recipe.RecipeId;
-                stepNumber = (context.RecipeSteps.Max(s => (int?)s.StepNumber) ?? 0) + 1;
+                // Every recipe numbers its steps from 1.
+                context.RecipeSteps.AddObject(new RecipeStep { StepNumber = 1, RecipeID = other.RecipeId, Text = "Toast" });
                 context.RecipeIngredients.AddObject(new RecipeIngredient { RecipeID = recipeId, Amount = 2, Unit = "cups", Preparation = "rolled" });
-                context.RecipeSteps.AddObject(new RecipeStep { StepNumber = stepNumber, RecipeID = recipeId, Text = "Simmer" });
+                context.RecipeSteps.AddObject(new RecipeStep { StepNumber = 1, RecipeID = recipeId, Text = "Simmer" });
                 context.SaveChanges();
             }
             using (var context = new ModelFirstRecipesContainer())
@@ -29,7 +32,7 @@ namespace CSharpTests
                 Assert.Equal("Porridge|Oats|cups rolled|Simmer", string.Join("|", recipe.RecipeName, recipe.Headnote,
                     ingredient.Unit + " " + ingredient.Preparation, step.Text));
                 Assert.Equal(2m, ingredient.Amount);
-                Assert.Equal(stepNumber, step.StepNumber);
+                Assert.Equal(1, step.StepNumber);
             }
         }
     }

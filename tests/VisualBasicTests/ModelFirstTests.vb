@@ -6,9 +6,13 @@ Public Class ModelFirstTests
         Dim name = "Porridge " & Guid.NewGuid().ToString()
         Using context As New ModelFirstRecipesContainer()
             Dim recipe As New Recipe With {.RecipeName = name}
-            recipe.RecipeIngredients.Add(New RecipeIngredient With {.Amount = 1.5D, .Unit = 2D, .Preparation = "rolled"})
-            recipe.RecipeSteps.Add(New RecipeStep With {.StepNumber = If(context.RecipeSteps.Max(Function(s) CType(s.StepNumber, Integer?)), 0) + 1, .Text = "Simmer"})
+            recipe.RecipeIngredients.Add(New RecipeIngredient With {.Amount = 1.5D, .Unit = "cups", .Preparation = "rolled"})
+            recipe.RecipeSteps.Add(New RecipeStep With {.StepNumber = 1, .Text = "Simmer"})
             context.Recipes.AddObject(recipe)
+            ' Every recipe numbers its steps from 1.
+            Dim other As New Recipe With {.RecipeName = "Toast"}
+            other.RecipeSteps.Add(New RecipeStep With {.StepNumber = 1, .Text = "Toast"})
+            context.Recipes.AddObject(other)
             context.SaveChanges()
         End Using
         Using context As New ModelFirstRecipesContainer()
@@ -16,7 +20,7 @@ Public Class ModelFirstTests
             Dim ingredient = recipe.RecipeIngredients.Single()
             Dim firstStep = recipe.RecipeSteps.Single()
             Assert.Equal("rolled|Simmer", ingredient.Preparation & "|" & firstStep.Text)
-            Assert.Equal(2D, ingredient.Unit.Value)
+            Assert.Equal("cups", ingredient.Unit)
             Assert.Same(recipe, ingredient.Recipe)
             Assert.Same(recipe, firstStep.Recipe)
         End Using
