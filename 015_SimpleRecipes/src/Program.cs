@@ -6,26 +6,26 @@ namespace SimpleRecipes
         {
             using (var context = new FluentEFChapter10Entities())
             {
-                var recipes = new Recipe();
-                recipes.RecipeName = "Denver Omelet";
-                context.Recipes.AddObject(recipes);
+                var recipe = new Recipe();
+                recipe.RecipeName = "Denver Omelet";
+                context.Recipes.AddObject(recipe);
 
-                var recipesDetail = new Recipe();
-                recipesDetail.RecipeName = "Related Test";
-                var childRecipe = new RecipeIngredient();
+                var relatedRecipe = new Recipe();
+                relatedRecipe.RecipeName = "Related Test";
+                var relatedIngredient = new RecipeIngredient();
                 // Adding the ingredient to the recipe's collection makes it part of the graph, so
                 // adding the recipe inserts both.
-                recipesDetail.RecipeIngredients.Add(childRecipe);
-                context.Recipes.AddObject(recipesDetail);
+                relatedRecipe.RecipeIngredients.Add(relatedIngredient);
+                context.Recipes.AddObject(relatedRecipe);
                 
-                var fat = new Recipe();
-                fat.RecipeName = "Child Test";
+                var parentRecipe = new Recipe();
+                parentRecipe.RecipeName = "Child Test";
 
-                var child = new RecipeIngredient();
-                fat.RecipeIngredients.Add(child);
+                var childIngredient = new RecipeIngredient();
+                parentRecipe.RecipeIngredients.Add(childIngredient);
                 // Only the ingredient is added to the context; the new recipe it is linked to is
                 // pulled in through the relationship and inserted along with it.
-                context.RecipeIngredients.AddObject(child);
+                context.RecipeIngredients.AddObject(childIngredient);
 
                 // All three graphs are inserted in one call.
                 context.SaveChanges();

@@ -10,13 +10,13 @@ Module Module1
         ' Each run drops and recreates the database, losing rows saved by earlier runs.
         Database.SetInitializer(New DropCreateDatabaseAlways(Of CFContext)())
 
-        Dim sw As New IngredientAmount
-        sw.Amount = 5
-        sw.Name = "some ingredient"
+        Dim ingredientAmount As New IngredientAmount
+        ingredientAmount.Amount = 5
+        ingredientAmount.Name = "some ingredient"
 
         Using db As New CFContext
             ' Percentage is left Nothing, so only the amount row is inserted.
-            db.Amounts.Add(sw)
+            db.Amounts.Add(ingredientAmount)
             db.SaveChanges()
         End Using
 

@@ -10,12 +10,12 @@ namespace CFAnnotations
             // Must run before the first context is used; every run drops the database and
             // recreates it, discarding all previously saved rows.
             Database.SetInitializer(new DropCreateDatabaseAlways<CFContext>());
-            IngredientAmount ingAmo = new IngredientAmount() { Amount = 5, Name = "some ingredient" };
-            using (CFContext _db = new CFContext())
+            IngredientAmount ingredientAmount = new IngredientAmount() { Amount = 5, Name = "some ingredient" };
+            using (CFContext db = new CFContext())
             {
-                _db.Amounts.Add(ingAmo);
+                db.Amounts.Add(ingredientAmount);
                 // Nothing is written until here.
-                _db.SaveChanges();
+                db.SaveChanges();
             }
         }
     }

@@ -9,12 +9,12 @@ namespace CodeFirstDataAccess
     {
         protected override void Seed(RecipeContext context)
         {
-            Recipe couscous = new Recipe();
-            couscous.RecipeName = "Seeded Recipe";
-            couscous.Headnote = "My second recipe";
+            Recipe recipe = new Recipe();
+            recipe.RecipeName = "Seeded Recipe";
+            recipe.Headnote = "My second recipe";
 
             // No SaveChanges here; the base initializer saves after Seed returns.
-            context.Recipes.Add(couscous);
+            context.Recipes.Add(recipe);
 
             base.Seed(context);
         }
